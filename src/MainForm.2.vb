@@ -1055,8 +1055,13 @@ Partial Public Class MainForm
         Me.ItalicsPanel.TabIndex = 200
         Me.ToolTip1.SetToolTip(Me.ItalicsPanel, "Italic Text")
         '
+        'PageSetupDialog1
+        '
+        Me.PageSetupDialog1.Document = Me.PrintDocument1
+        '
         'PrintDialog1
         '
+        Me.PrintDialog1.Document = Me.PrintDocument1
         Me.PrintDialog1.UseEXDialog = True
         '
         'PrintPreviewDialog1
@@ -1064,6 +1069,7 @@ Partial Public Class MainForm
         Me.PrintPreviewDialog1.AutoScrollMargin = New System.Drawing.Size(0, 0)
         Me.PrintPreviewDialog1.AutoScrollMinSize = New System.Drawing.Size(0, 0)
         Me.PrintPreviewDialog1.ClientSize = New System.Drawing.Size(400, 300)
+        Me.PrintPreviewDialog1.Document = Me.PrintDocument1
         Me.PrintPreviewDialog1.Enabled = True
         Me.PrintPreviewDialog1.Icon = CType(resources.GetObject("PrintPreviewDialog1.Icon"), System.Drawing.Icon)
         Me.PrintPreviewDialog1.Name = "PrintPreviewDialog1"

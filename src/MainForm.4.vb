@@ -339,7 +339,7 @@ Restart:
     Private Sub mnuRedo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRedo.Click
         Try
             If Editor.CanRedo Then
-                Editor().Redo()
+                Editor.Redo()
             End If
         Catch ex As Exception
         End Try

@@ -131,6 +131,16 @@ Partial Public Class MainForm
 
     End Sub
 
+    Private Sub FindToolButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FindToolButton.Click
+        mnuFind.PerformClick()
+
+    End Sub
+
+    Private Sub HelpToolButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HelpToolButton.Click
+        mnuDocumentation.PerformClick()
+
+    End Sub
+
 
     Function encodeString(ByVal S As String) As String
         Dim strcode As String = ""

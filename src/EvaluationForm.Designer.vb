@@ -1,0 +1,79 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EvaluationForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.RegisterButton = New System.Windows.Forms.Button()
+        Me.ContinueButton = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(12, 12)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(296, 30)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "You are evaluating PasswordKeeperPlus. If you have a registration key, click Register."
+        '
+        'RegisterButton
+        '
+        Me.RegisterButton.Location = New System.Drawing.Point(152, 45)
+        Me.RegisterButton.Name = "RegisterButton"
+        Me.RegisterButton.Size = New System.Drawing.Size(75, 23)
+        Me.RegisterButton.TabIndex = 1
+        Me.RegisterButton.Text = "Register"
+        Me.RegisterButton.UseVisualStyleBackColor = True
+        '
+        'ContinueButton
+        '
+        Me.ContinueButton.Location = New System.Drawing.Point(233, 45)
+        Me.ContinueButton.Name = "ContinueButton"
+        Me.ContinueButton.Size = New System.Drawing.Size(75, 23)
+        Me.ContinueButton.TabIndex = 2
+        Me.ContinueButton.Text = "Continue"
+        Me.ContinueButton.UseVisualStyleBackColor = True
+        '
+        'EvaluationForm
+        '
+        Me.AcceptButton = Me.ContinueButton
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(320, 80)
+        Me.Controls.Add(Me.ContinueButton)
+        Me.Controls.Add(Me.RegisterButton)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "EvaluationForm"
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Evaluation"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents RegisterButton As System.Windows.Forms.Button
+    Friend WithEvents ContinueButton As System.Windows.Forms.Button
+End Class

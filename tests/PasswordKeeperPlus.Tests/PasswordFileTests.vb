@@ -1,0 +1,83 @@
+Imports System.IO
+Imports PasswordKeeperPlus
+
+' Mono's RichTextBox ends a page read back from its RTF with one more line break; TrimEnd sets it aside.
+Public Class PasswordFileTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub NewPasswordGivesTenEmptyEnabledPages()
+        Run(Sub()
+                Dim form As MainForm = Open("brand new 1")
+                Assert.False(File.Exists(FileOf(form)))
+                Assert.True(form.TabControl1.Enabled)
+                Assert.True(form.ToolStrip1.Enabled)
+                For Each page As TabPage In form.TabControl1.TabPages
+                    Assert.Equal("", page.Controls(0).Text)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedPagesAreReadBackWithTheSamePassword()
+        Run(Sub()
+                Dim form As MainForm = Open("kept pages")
+                form.RichTextBox1.Text = "bank pin 1234"
+                form.RichTextBox7.Text = "mail password"
+                form.SaveToolButton.PerformClick()
+                form.Close()
+                form = Open("kept pages")
+                Assert.Equal("bank pin 1234", form.RichTextBox1.Text.TrimEnd())
+                Assert.Equal("", form.RichTextBox2.Text.TrimEnd())
+                Assert.Equal("mail password", form.RichTextBox7.Text.TrimEnd())
+                Assert.True(form.txtMasterPassword.ReadOnly)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnotherPasswordOpensAnotherFile()
+        Run(Sub()
+                Dim form As MainForm = Open("first file")
+                form.RichTextBox1.Text = "first"
+                form.Close()
+                form = Open("second file")
+                Assert.Equal("", form.RichTextBox1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PasswordsDifferingInCaseOrSymbolsOpenTheSameFile()
+        Run(Sub()
+                Dim form As MainForm = Open("Same-File 42")
+                form.RichTextBox1.Text = "shared"
+                form.Close()
+                form = Open("samefile42!")
+                Assert.Equal("shared", form.RichTextBox1.Text.TrimEnd())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EnterOnAnEmptyBoxAndFunctionKeysOpenTheirOwnFiles()
+        Run(Sub()
+                Dim form As MainForm = Open("")
+                Assert.Equal("returnkey", form.txtMasterPassword.Text)
+                Dim returnKeyFile As String = FileOf(form)
+                form.Close()
+                form = Start()
+                Raise(form.txtMasterPassword, "OnKeyDown", New KeyEventArgs(Keys.F1))
+                Assert.Equal("keyf1", form.txtMasterPassword.Text)
+                Assert.True(form.TabControl1.Enabled)
+                Assert.NotEqual(returnKeyFile, FileOf(form))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Simple3DesDecryptsWhatItEncrypted()
+        Dim cipher As New Simple3Des("PASSWORD")
+        Dim secret As String = "{\rtf1 pin 1234}~pg##~"
+        Dim encrypted As String = cipher.EncryptData(secret)
+        Assert.NotEqual(secret, encrypted)
+        Assert.Equal(secret, New Simple3Des("PASSWORD").DecryptData(encrypted))
+    End Sub
+
+End Class
