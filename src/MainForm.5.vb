@@ -99,7 +99,7 @@ Partial Public Class MainForm
 
     Private Sub FontDialog1_Apply(ByVal sender As Object, ByVal e As EventArgs) Handles FontDialog1.Apply
 
-        Editor.SelectionFont = FontDialog1.Font
+        Editor.SelectionFont = New Font(FontDialog1.Font, FontDialog1.Font.Style)
     End Sub
 
     Private Sub PrintToolButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolButton.Click

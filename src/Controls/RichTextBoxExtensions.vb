@@ -16,6 +16,8 @@ Namespace Controls.RichTextBox.Extensions
         <Extension()>
         Public Sub Print(ByVal Box As System.Windows.Forms.RichTextBox)
             If MainForm.PrintDialog1.ShowDialog() = DialogResult.OK Then
+                ' Under Mono a preview leaves its own controller on the document; a standard one prints.
+                MainForm.PrintDocument1.PrintController = New StandardPrintController()
                 StartDocument(Box).Print()
             End If
         End Sub

@@ -43,9 +43,12 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PrintSendsAJobToThePrinter()
+    Public Sub PrintAfterAPreviewSendsAJobToThePrinter()
         Run(Sub()
                 Dim form As MainForm = WithText(3)
+                WhenModal(Sub(preview) preview.Close())
+                form.mnuPreview.PerformClick()
+                Pages.Clear()
                 Dim spool As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
                 Directory.CreateDirectory(spool)
                 Dim before As String() = Directory.GetFiles(spool)

@@ -59,10 +59,12 @@ Public Class StyleTests
                               PickSize(dialog, 22)
                               Answer(dialog, "Apply")
                               applied = form.RichTextBox1.SelectionFont.SizeInPoints
+                              Found(Of CheckBox)(dialog, "Underlined").Checked = True
                               Answer(dialog, "OK")
                           End Sub)
                 Click(form.FontPanel)
                 Assert.Equal(22, applied)
+                Assert.True(form.RichTextBox1.SelectionFont.Underline)
                 Assert.Equal(items + 1, form.FontsComboBox.Items.Count)
                 form.RichTextBox1.Select(5, 4)
                 form.FontsComboBox.SelectedIndex = items
