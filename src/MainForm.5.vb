@@ -99,6 +99,7 @@ Partial Public Class MainForm
 
     Private Sub FontDialog1_Apply(ByVal sender As Object, ByVal e As EventArgs) Handles FontDialog1.Apply
 
+        ' A copy: under Mono the dialog disposes its fonts as the choice in it changes.
         Editor.SelectionFont = New Font(FontDialog1.Font, FontDialog1.Font.Style)
     End Sub
 

@@ -14,7 +14,7 @@ Public Class HelpTests
                               about.Close()
                           End Sub)
                 form.mnuAbout.PerformClick()
-                Assert.Equal(New String() {"About PasswordKeeperPlus", "PasswordKeeperPlus", "Version 3.0.0.0", "Written by Jane Roe ©", "Keeps your passwords and other sensitive information in ten encrypted pages."}, shown)
+                Assert.Equal(New String() {"About PasswordKeeperPlus", "PasswordKeeperPlus", "Version 3.0.0.0", "Written by Jane Roe ©", "Password Keeper helps you maintain your computer sensitive information such computer passwords, bank account numbers, card numbers and other information in a secure and easily accessible way."}, shown)
             End Sub)
     End Sub
 
@@ -41,19 +41,6 @@ Public Class HelpTests
                 Dim find As FindFrm = Global.PasswordKeeperPlus.My.MyProject.Forms.FindFrm
                 Assert.True(find.Visible)
                 find.Close()
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub RightClickShowsThenHidesTheFilePath()
-        Run(Sub()
-                Dim form As MainForm = Open("help tests")
-                Raise(form, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
-                Assert.True(form.PathLabel.Visible)
-                Assert.Equal(FileOf(form), form.PathLabel.Text)
-                Assert.EndsWith("\B1NVJ1XJXB1NVJ1XJX.com", form.PathLabel.Text)
-                Raise(form, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
-                Assert.False(form.PathLabel.Visible)
             End Sub)
     End Sub
 

@@ -72,6 +72,19 @@ Public Class PasswordFileTests
     End Sub
 
     <Fact>
+    Public Sub RightClickShowsThenHidesTheFilePath()
+        Run(Sub()
+                Dim form As MainForm = Open("help tests")
+                Raise(form, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+                Assert.True(form.PathLabel.Visible)
+                Assert.Equal(FileOf(form), form.PathLabel.Text)
+                Assert.EndsWith("\B1NVJ1XJXB1NVJ1XJX.com", form.PathLabel.Text)
+                Raise(form, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+                Assert.False(form.PathLabel.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Simple3DesDecryptsWhatItEncrypted()
         Dim cipher As New Simple3Des("PASSWORD")
         Dim secret As String = "{\rtf1 pin 1234}~pg##~"
