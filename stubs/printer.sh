@@ -8,5 +8,6 @@ if ! command -v lpadmin >/dev/null || [ ! -f /usr/share/ppd/cups-pdf/CUPS-PDF_op
     DEBIAN_FRONTEND=noninteractive apt-get install -y --no-install-recommends cups printer-driver-cups-pdf
 fi
 pgrep -x cupsd >/dev/null || cupsd
+for wait in 1 2 3 4 5 6 7 8 9 10; do lpstat -r | grep -q 'scheduler is running' && break; sleep 1; done
 lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 lpoptions -d PDF >/dev/null
