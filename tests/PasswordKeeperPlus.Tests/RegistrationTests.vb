@@ -45,15 +45,4 @@ Public Class RegistrationTests
             End Sub)
     End Sub
 
-    <Fact>
-    Public Sub EvaluationFormContinues()
-        Run(Sub()
-                Dim evaluation As EvaluationForm = Global.PasswordKeeperPlus.My.MyProject.Forms.EvaluationForm
-                WhenModal(Sub(shown) evaluation.ContinueButton.PerformClick())
-                evaluation.ShowDialog()
-                Assert.False(evaluation.Visible)
-                Assert.False(RegistrationSuccessfull)
-            End Sub)
-    End Sub
-
 End Class

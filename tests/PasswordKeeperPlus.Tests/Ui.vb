@@ -158,7 +158,8 @@ Public MustInherit Class ProgramTest
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Run(Sub()
-                If Global.PasswordKeeperPlus.My.MyProject.Forms.m_MainForm IsNot Nothing Then Program.Close()
+                Dim running As MainForm = Global.PasswordKeeperPlus.My.MyProject.Forms.m_MainForm
+                If running IsNot Nothing AndAlso Not running.IsDisposed Then running.Close()
                 For Each path As String In Written
                     File.Delete(path)
                 Next
