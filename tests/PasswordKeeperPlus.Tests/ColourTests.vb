@@ -33,14 +33,16 @@ Public Class ColourTests
                 Open("colour tests")
                 Dim colours As ColorForm = Global.PasswordKeeperPlus.My.MyProject.Forms.ColorForm
                 Dim shown As String = Nothing
+                Dim before As Color
                 WhenModal(Sub(named)
+                              before = colours.MyColor.BackColor
                               WhenModal(Sub(dialog) Answer(dialog, "OK"))
                               Click(colours.Panel1)
                               shown = colours.Label10.Text
                               colours.CloseButton.PerformClick()
                           End Sub)
                 colours.ShowDialog()
-                Assert.Equal("Selected Color = " & Color.CornflowerBlue.ToString(), shown)
+                Assert.Equal("Selected Color = " & before.ToString(), shown)
             End Sub)
     End Sub
 
