@@ -218,6 +218,8 @@ Restart:
                 RichTextBox9.Rtf = page(9)
                 RichTextBox10.Rtf = page(10)
             Catch ex As Exception
+                MsgBox("I am unable to read the Password File.  File may be corrupted!  Sorry !!!", MsgBoxStyle.Exclamation, Me.Text)
+                Filename = ""   'keeps the saves from overwriting the pages that were not read
             End Try
             RichTextBox1.SelectionStart = 0 ' Put cursor position at beginning
             RichTextBox1.SelectionLength = 0

@@ -16,7 +16,8 @@ Partial Public Class MainForm
         Dim TimeDate As String
         TimeDate = Date.Now.ToLongTimeString & MyConst & Date.Now.ToLongDateString
         Dim x As Integer = Editor.SelectionStart
-        Editor.Text = Editor.Text.Insert(x, TimeDate)
+        Editor.Select(x, 0)
+        Editor.SelectedText = TimeDate
         Editor.SelectionLength = 0
         Editor.SelectionStart = x + TimeDate.Length
 
@@ -283,7 +284,7 @@ returnNothing:
 
         If Er.Trim.Length > 0 Then
             Beep()
-            MessageBox.Show(Er & vbCrLf, "me.text", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show(Er & vbCrLf, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
 
 
@@ -497,9 +498,7 @@ returnNothing:
         Close()
     End Sub
     Public Sub pauseSec(ByVal S As Double)
-        Dim Pstart As Double = Microsoft.VisualBasic.DateAndTime.Timer()
-        Do While (Microsoft.VisualBasic.DateAndTime.Timer < Pstart + S)
-        Loop
+        System.Threading.Thread.Sleep(CInt(S * 1000))
     End Sub
 
     Private Sub RichTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown, RichTextBox2.KeyDown, _

@@ -1,7 +1,7 @@
 Public Class FindFrm
 
     Private Sub FindFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.FindForm().Left = MainForm.Editor.Left + 200
+        Me.FindForm().Left = MainForm.Left + 200
         Me.FindForm().Top = MainForm.Top + 200
 
     End Sub
@@ -37,11 +37,11 @@ Public Class FindFrm
         Dim found As Integer = MainForm.Editor.SelectionStart
 
         If chkCase.Checked Then
-            ' Starting one past the current selection keeps Find from returning the match already
-            ' selected.
-            found = MainForm.Editor.Find(searchWord.Text, MainForm.Editor.SelectionStart + 1, RichTextBoxFinds.MatchCase)
+            ' Starting one past a selected match keeps Find from returning it again; with no
+            ' selection, as after Replace, the search starts at the caret.
+            found = MainForm.Editor.Find(searchWord.Text, MainForm.Editor.SelectionStart + Math.Min(MainForm.Editor.SelectionLength, 1), RichTextBoxFinds.MatchCase)
         Else
-            found = MainForm.Editor.Find(searchWord.Text, MainForm.Editor.SelectionStart + 1, RichTextBoxFinds.None)
+            found = MainForm.Editor.Find(searchWord.Text, MainForm.Editor.SelectionStart + Math.Min(MainForm.Editor.SelectionLength, 1), RichTextBoxFinds.None)
         End If
 
         If found = -1 Then

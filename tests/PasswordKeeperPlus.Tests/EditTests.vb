@@ -77,10 +77,14 @@ Public Class EditTests
     Public Sub InsertTimeDateAtTheCaret()
         Run(Sub()
                 Dim form As MainForm = Page("[]")
+                form.RichTextBox3.Select(0, 1)
+                form.mnuBold.PerformClick()
                 form.RichTextBox3.Select(1, 0)
                 form.mnuInsertTimeDate.PerformClick()
                 Assert.EndsWith(" " & Date.Now.ToLongDateString() & "]", form.RichTextBox3.Text)
                 Assert.Equal(form.RichTextBox3.Text.Length - 1, form.RichTextBox3.SelectionStart)
+                form.RichTextBox3.Select(0, 1)
+                Assert.True(form.RichTextBox3.SelectionFont.Bold)
             End Sub)
     End Sub
 

@@ -43,6 +43,12 @@ Public Class FindTests
                 find.ReplaceButton.PerformClick()
                 Assert.Equal("new and old", Program.RichTextBox1.Text)
                 Assert.Equal(8, Program.RichTextBox1.SelectionStart)
+                Program.RichTextBox1.Text = "oldold"
+                find.FindButton.PerformClick()
+                find.ReplaceButton.PerformClick()
+                Assert.Equal("newold", Program.RichTextBox1.Text)
+                Assert.Equal(3, Program.RichTextBox1.SelectionStart)
+                Assert.Equal(3, Program.RichTextBox1.SelectionLength)
             End Sub)
     End Sub
 

@@ -35,6 +35,30 @@ Public Class PasswordFileTests
     End Sub
 
     <Fact>
+    Public Sub APageThatIsNotRichTextIsToldAndTheFileIsNotOverwritten()
+        Run(Sub()
+                Dim form As MainForm = Open("bad page")
+                Dim path As String = FileOf(form)
+                form.Close()
+                Dim kept As String = New Simple3Des("BADPAGE").EncryptData("{\rtf1 first}~pg##~{\rtf1 \'zz}~pg##~{\rtf1 third}~pg##~")
+                File.WriteAllText(path, kept)
+                Dim said As Form = Nothing
+                WhenModal(Sub(box)
+                              said = box
+                              box.Close()
+                          End Sub)
+                form = Start()
+                form.txtMasterPassword.Text = "bad page"
+                PressEnter(form.txtMasterPassword)
+                Assert.NotNull(said)
+                Assert.Equal("first", form.RichTextBox1.Text.TrimEnd())
+                form.RichTextBox3.Text = "typed after"
+                form.Close()
+                Assert.Equal(kept, File.ReadAllText(path))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnotherPasswordOpensAnotherFile()
         Run(Sub()
                 Dim form As MainForm = Open("first file")
