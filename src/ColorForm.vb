@@ -8,13 +8,13 @@ Public Class ColorForm
     Private Sub ColorForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Size = Panel2.Size
         FormBorderStyle = Windows.Forms.FormBorderStyle.None
-        Dim MyColor As Color
+        Dim namedColor As Color
         AllColors.Clear()
         Dim strColor As String
         For Each strColor In [Enum].GetNames(GetType(KnownColor))
-            MyColor = Color.FromName(strColor)
-            If (Not (MyColor.IsSystemColor)) Then
-                AllColors.Add(MyColor)
+            namedColor = Color.FromName(strColor)
+            If (Not (namedColor.IsSystemColor)) Then
+                AllColors.Add(namedColor)
             End If
         Next
 
@@ -64,11 +64,11 @@ Public Class ColorForm
         Dim f As Color = sender.backcolor
         Me.Label10.Text = "Selected Color: " & f.Name.ToString()
         Me.MyColor.BackColor = f
-        CurrectColor = f
+        CurrentColor = f
         Me.Close()
     End Sub
 
-    Private Sub ClearForm_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseHover
+    Private Sub ColorForm_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseHover
 
     End Sub
 

@@ -18,7 +18,7 @@ Module Globals
     'PasswordKeeper 1.50.05 Done
     Public MaxCount As Integer = 10
 
-    Public CurrectColor As Color = Color.Black
+    Public CurrentColor As Color = Color.Black
 
     'Tells me if I can print or not PasswordKeeper 2.0.0.0
     Public OKPrint As Boolean = True

@@ -108,19 +108,19 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub mnuSetDefaultColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSetDefaultColor.Click
-        ' Applies whatever CurrectColor holds once ColorForm closes.
+        ' Applies whatever CurrentColor holds once ColorForm closes.
         ColorForm.ShowDialog()
-        RichTextBox1.ForeColor = CurrectColor
-        RichTextBox2.ForeColor = CurrectColor
-        RichTextBox3.ForeColor = CurrectColor
-        RichTextBox4.ForeColor = CurrectColor
-        RichTextBox5.ForeColor = CurrectColor
-        RichTextBox6.ForeColor = CurrectColor
-        RichTextBox7.ForeColor = CurrectColor
-        RichTextBox8.ForeColor = CurrectColor
-        RichTextBox9.ForeColor = CurrectColor
-        RichTextBox10.ForeColor = CurrectColor
-        My.Settings.TextColor = CurrectColor
+        RichTextBox1.ForeColor = CurrentColor
+        RichTextBox2.ForeColor = CurrentColor
+        RichTextBox3.ForeColor = CurrentColor
+        RichTextBox4.ForeColor = CurrentColor
+        RichTextBox5.ForeColor = CurrentColor
+        RichTextBox6.ForeColor = CurrentColor
+        RichTextBox7.ForeColor = CurrentColor
+        RichTextBox8.ForeColor = CurrentColor
+        RichTextBox9.ForeColor = CurrentColor
+        RichTextBox10.ForeColor = CurrentColor
+        My.Settings.TextColor = CurrentColor
     End Sub
 
     Private Sub mnuSetPageTitles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSetPageTitles.Click
@@ -129,21 +129,21 @@ Partial Public Class MainForm
 
 #Region "Timer"
 
-    Private Sub HColorPictureBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ColorPictureBox.MouseDown
+    Private Sub ColorPictureBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ColorPictureBox.MouseDown
         Dim bmp As Bitmap = DirectCast(ColorPictureBox.Image, Bitmap)
-        Dim pixe1 As Color = Color.Black
+        Dim pixel As Color = Color.Black
         Try
             ' GetPixel throws when the click falls outside the bitmap or no image is set; the
             ' catch then returns without changing the colour.
-            pixe1 = bmp.GetPixel(e.X, e.Y)
+            pixel = bmp.GetPixel(e.X, e.Y)
             ' Clicks on this exact near-white pixel are ignored, so the selection colour and
-            ' CurrectColor stay unchanged.
-            If pixe1 = Color.FromArgb(255, 250, 250, 250) Then Return   'we don't want this color.
+            ' CurrentColor stay unchanged.
+            If pixel = Color.FromArgb(255, 250, 250, 250) Then Return   'we don't want this color.
         Catch ex As Exception
             Return
         End Try
-        CurrectColor = pixe1
-        Editor.SelectionColor = CurrectColor
+        CurrentColor = pixel
+        Editor.SelectionColor = CurrentColor
         ' Collapses the selection once it is coloured.
         Editor.SelectionLength = 0
     End Sub

@@ -304,8 +304,8 @@ returnNothing:
         Debug.Print(sender.ToString)
 
 
-        Dim AllText As String
-        AllText = RichTextBox1.Rtf & pageDivider & RichTextBox2.Rtf & pageDivider & RichTextBox3.Rtf _
+        Dim pagesText As String
+        pagesText = RichTextBox1.Rtf & pageDivider & RichTextBox2.Rtf & pageDivider & RichTextBox3.Rtf _
                   & pageDivider & RichTextBox4.Rtf & pageDivider & RichTextBox5.Rtf & pageDivider _
                   & RichTextBox6.Rtf & pageDivider & RichTextBox7.Rtf & pageDivider & RichTextBox8.Rtf & pageDivider _
                   & RichTextBox9.Rtf & pageDivider & RichTextBox10.Rtf & pageDivider
@@ -314,7 +314,7 @@ returnNothing:
             Dim tempFn1 As Integer = FreeFile()
             FileOpen(tempFn1, Filename, OpenMode.Output)
 
-            PrintLine(tempFn1, DoEncoding(AllText, MasterPW))
+            PrintLine(tempFn1, DoEncoding(pagesText, MasterPW))
             FileClose(tempFn1)
             ButnSave.Visible = False
             SavedLabel.Visible = True
@@ -501,7 +501,7 @@ returnNothing:
         System.Threading.Thread.Sleep(CInt(S * 1000))
     End Sub
 
-    Private Sub RichTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown, RichTextBox2.KeyDown, _
+    Private Sub RichTextBoxAll_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown, RichTextBox2.KeyDown, _
         RichTextBox3.KeyDown, RichTextBox4.KeyDown, RichTextBox5.KeyDown, RichTextBox6.KeyDown, _
         RichTextBox7.KeyDown, RichTextBox8.KeyDown, RichTextBox9.KeyDown, RichTextBox10.KeyDown
 
@@ -545,7 +545,7 @@ returnNothing:
 
     Private Sub ColorButtonPanel_Click(sender As Object, e As EventArgs) Handles ColorButtonPanel.Click
         ColorForm.ShowDialog()
-        Editor.SelectionColor = CurrectColor
+        Editor.SelectionColor = CurrentColor
         Editor.SelectionLength = 0
     End Sub
 

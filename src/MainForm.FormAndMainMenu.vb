@@ -8,11 +8,11 @@ Partial Public Class MainForm
 #Region "form controls"
 
     Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim text As String = CurrentAllText()
-        If AllText <> text Then
+        Dim currentText As String = CurrentAllText()
+        If AllText <> currentText Then
             Me.Cursor = Cursors.WaitCursor
             SaveUserDoc()
-            AllText = text
+            AllText = currentText
             Me.Cursor = Cursors.Arrow
         End If
         My.Settings.fnt = RichTextBox1.Font
@@ -148,14 +148,14 @@ Restart:
         Dim NUMCHAR As String = "ZTUK1A3BO52N8CSVQWXJ96IDYFLHG7P4MRE0"
         Dim TextBuffer As String
         Dim numchars As Integer = ALPHACHARS.Length
-        MasterPw = CleanInput(txtMasterPassword.Text.ToUpper)
+        MasterPW = CleanInput(txtMasterPassword.Text.ToUpper)
         EnterYourMasterPasswordPromtLabel.Visible = False
         TabControl1.Enabled = True
         RichTextBox1.Focus()
         Dim filedesignator As String = ""
-        If MasterPw.Length > 0 Then
-            For i As Integer = 0 To (MasterPw.Length - 1)
-                Dim C As Char = MasterPw.Substring(i)
+        If MasterPW.Length > 0 Then
+            For i As Integer = 0 To (MasterPW.Length - 1)
+                Dim C As Char = MasterPW.Substring(i)
                 Dim x As Integer = ALPHACHARS.IndexOf(C)
                 If x > -1 Then
                     filedesignator += NUMCHAR.Substring(x, 1)
@@ -174,7 +174,7 @@ Restart:
             TextBuffer = Space(DataLength)
             FileGet(MyFile, TextBuffer)
             FileClose(MyFile)
-            Dim masterfiletext As String = DoDecoding(TextBuffer, MasterPw)
+            Dim masterfiletext As String = DoDecoding(TextBuffer, MasterPW)
             If masterfiletext = "bad file" Then
                 MsgBox("I am unable to read the Password File.  File may be corrupted!  Sorry !!!", MsgBoxStyle.Exclamation, Me.Text)
                 CloseButton.Focus()

@@ -52,7 +52,7 @@ Public Class ColourTests
                 Dim form As MainForm = Selected()
                 Dim pixel As Color = DirectCast(form.ColorPictureBox.Image, Bitmap).GetPixel(170, 8)
                 Raise(form.ColorPictureBox, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 170, 8, 0))
-                Assert.Equal(pixel, CurrectColor)
+                Assert.Equal(pixel, CurrentColor)
                 form.RichTextBox1.Select(0, 3)
                 Assert.Equal(pixel.ToArgb(), form.RichTextBox1.SelectionColor.ToArgb())
                 Assert.NotEqual(DirectCast(form.ColorPictureBox.Image, Bitmap).GetPixel(10, 8), pixel)
