@@ -62,7 +62,7 @@ Public Class ColorForm
     Private Sub ColorSelect(sender As System.Object, e As System.EventArgs)
         System.Diagnostics.Debug.Print(sender.name)
         Dim f As Color = sender.backcolor
-        Me.Label10.Text = "Selected Color: " & f.Name.ToString()
+        Me.Label10.Text = "Selected Color: " & f.Name
         Me.MyColor.BackColor = f
         CurrentColor = f
         Me.Close()

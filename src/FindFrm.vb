@@ -1,8 +1,8 @@
 Public Class FindFrm
 
     Private Sub FindFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.FindForm().Left = MainForm.Left + 200
-        Me.FindForm().Top = MainForm.Top + 200
+        Me.Left = MainForm.Left + 200
+        Me.Top = MainForm.Top + 200
 
     End Sub
 

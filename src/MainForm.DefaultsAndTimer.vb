@@ -4,16 +4,13 @@ Imports System.Security.Cryptography
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-#Region "UI"
-#End Region
-
 #Region "Documentation Menu Items"
     
     Private Sub mnuDocumentation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDocumentation.Click
         Try
             ' The relative path resolves against the working directory; any failure to open shows
             ' the message.
-            Dim p As Process = Process.Start("PasswordKeeperPlus.pdf")
+            Process.Start("PasswordKeeperPlus.pdf")
         Catch ex As Exception
             MsgBox("PasswordKeeperPlus.pdf not found. Documentation not available.", MsgBoxStyle.Exclamation, Text)
         End Try
@@ -31,28 +28,24 @@ Partial Public Class MainForm
     Private Sub LabelSmallText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelSmallText.Click
         ' Takes the font name from RichTextBox1, not from the editor, so resizing also switches
         ' the selection to page one's font. Sizes are in points.
-        Dim fnt As Font = New Font(RichTextBox1.Font.Name, 10)
-        Editor.SelectionFont = fnt
+        Editor.SelectionFont = New Font(RichTextBox1.Font.Name, 10)
     End Sub
 
     Private Sub LabelMediumText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelMediumText.Click
-        Dim fnt As Font = New Font(RichTextBox1.Font.Name, 16)
-        Editor.SelectionFont = fnt
+        Editor.SelectionFont = New Font(RichTextBox1.Font.Name, 16)
     End Sub
 
     Private Sub LabelLargeText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelLargeText.Click
-        Dim fnt As Font = New Font(RichTextBox1.Font.Name, 20)
-        Editor.SelectionFont = fnt
+        Editor.SelectionFont = New Font(RichTextBox1.Font.Name, 20)
     End Sub
 
     Private Sub LabelAllText_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelSmallText.MouseEnter, LabelMediumText.MouseEnter, LabelLargeText.MouseEnter
-        ' The late-bound sender must expose BorderStyle; the enum member is reached through its
-        ' current value.
-        sender.borderstyle = sender.borderstyle.Fixed3D
+        ' The late-bound sender must expose BorderStyle.
+        sender.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
     Private Sub LabelAllText_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelSmallText.MouseLeave, LabelMediumText.MouseLeave, LabelLargeText.MouseLeave
-        sender.borderstyle = sender.borderstyle.none
+        sender.BorderStyle = BorderStyle.None
     End Sub
 #End Region
 

@@ -12,9 +12,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     Private Sub mnuInsertTimeDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInsertTimeDate.Click
-        Const MyConst = " "
-        Dim TimeDate As String
-        TimeDate = Date.Now.ToLongTimeString & MyConst & Date.Now.ToLongDateString
+        Dim TimeDate As String = Date.Now.ToLongTimeString & " " & Date.Now.ToLongDateString
         Dim x As Integer = Editor.SelectionStart
         Editor.Select(x, 0)
         Editor.SelectedText = TimeDate
@@ -196,45 +194,28 @@ Partial Public Class MainForm
     End Function
     Private Function DoEncoding(ByVal PlainText As String, ByVal PW As String) As String
 
-        Dim encrypted As String
-
-        Dim tempPW As String = PW.Trim
-
         If PW = String.Empty Then
             MsgBox("The password is not declared")
-            DoEncoding = ""
-            Exit Function
+            Return ""
 
         Else
 
-            Dim s3 As New Simple3Des(tempPW)
-            encrypted = s3.EncryptData(PlainText)
-
-
-            Return encrypted
+            Dim s3 As New Simple3Des(PW.Trim)
+            Return s3.EncryptData(PlainText)
         End If
 
     End Function
     Private Function DoDecoding(ByVal cipherText As String, ByVal PW As String) As String
 
-        Dim Decrypted As String
-
-
         Dim s3 As New Simple3Des(PW)
 
         Try
-            Decrypted = s3.DecryptData(cipherText)
+            Return s3.DecryptData(cipherText)
         Catch cex As System.Security.Cryptography.CryptographicException
             MsgBox("The data could not be decrypted with the given password.")
-            GoTo returnNothing
         End Try
 
-
-        Return Decrypted
-
-returnNothing:
-        Dim dec As String = ""
-        Return dec
+        Return ""
 
     End Function
     Private Sub SaveToolButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolButton.Click
@@ -291,11 +272,9 @@ returnNothing:
     End Sub
     Private Sub FontsComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontsComboBox.SelectedIndexChanged
 
-        Dim ConvertToString As String
-        ConvertToString = FontsComboBox.SelectedItem.ToString
         Dim tc As TypeConverter = TypeDescriptor.GetConverter(GetType(Font))
 
-        Editor.SelectionFont = DirectCast(tc.ConvertFromString(ConvertToString), Font)
+        Editor.SelectionFont = tc.ConvertFromString(FontsComboBox.SelectedItem.ToString)
 
     End Sub
 
@@ -362,9 +341,7 @@ returnNothing:
 
     Private Sub txtMasterPassword_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtMasterPassword.KeyPress
 
-        Dim CharE As Short = Asc(eventArgs.KeyChar)
-
-        If (CharE = 13) Then
+        If eventArgs.KeyChar = ControlChars.Cr Then
             eventArgs.Handled = True
             If txtMasterPassword.Text.Trim = String.Empty Then
                 txtMasterPassword.Text = "returnkey"
@@ -376,9 +353,7 @@ returnNothing:
 
     Private Sub txtMasterPassword_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMasterPassword.KeyDown
 
-        Dim CharE As Keys = e.KeyCode
-
-        Select Case CharE
+        Select Case e.KeyCode
             Case Keys.F1
                 txtMasterPassword.Text = "keyf1"
                 OpenMasterFile()
@@ -430,24 +405,19 @@ returnNothing:
 
     Private Function CurrentAllText() As String
 
-        Dim AllText As String
-        AllText = RichTextBox1.Rtf & pageDivider & RichTextBox2.Rtf & pageDivider & RichTextBox3.Rtf _
+        Return RichTextBox1.Rtf & pageDivider & RichTextBox2.Rtf & pageDivider & RichTextBox3.Rtf _
                   & pageDivider & RichTextBox4.Rtf & pageDivider & RichTextBox5.Rtf & pageDivider _
                   & RichTextBox6.Rtf & pageDivider & RichTextBox7.Rtf & pageDivider & RichTextBox8.Rtf & pageDivider _
                   & RichTextBox9.Rtf & pageDivider & RichTextBox10.Rtf & pageDivider
 
-        Return AllText
-
     End Function
     Private Sub SaveUserDoc()
-
-        Dim AllText As String = CurrentAllText()
 
         If Filename.Length > 0 Then
             Dim tempFn1 As Integer = FreeFile()
             FileOpen(tempFn1, Filename, OpenMode.Output)
 
-            PrintLine(tempFn1, DoEncoding(AllText, MasterPW))
+            PrintLine(tempFn1, DoEncoding(CurrentAllText(), MasterPW))
             FileClose(tempFn1)
 
             SavedLabel.Visible = True

@@ -147,7 +147,6 @@ Restart:
         Dim ALPHACHARS As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789"
         Dim NUMCHAR As String = "ZTUK1A3BO52N8CSVQWXJ96IDYFLHG7P4MRE0"
         Dim TextBuffer As String
-        Dim numchars As Integer = ALPHACHARS.Length
         MasterPW = CleanInput(txtMasterPassword.Text.ToUpper)
         EnterYourMasterPasswordPromtLabel.Visible = False
         TabControl1.Enabled = True
@@ -164,8 +163,7 @@ Restart:
         Else
             filedesignator = "Pk2011j"
         End If
-        Dim newfilepath As String = Application.StartupPath & "\"
-        Filename = newfilepath & filedesignator & filedesignator & ".com".ToLower()
+        Filename = Application.StartupPath & "\" & filedesignator & filedesignator & ".com"
         If File.Exists(Filename) Then
             txtMasterPassword.ReadOnly = True
             Dim MyFile As Integer = FreeFile()
@@ -200,7 +198,7 @@ Restart:
                 Dim x As Integer = masterfiletext.IndexOf(pageDivider)
                 If x > -1 Then
                     page(p) = masterfiletext.Substring(0, x)
-                    masterfiletext = masterfiletext.Substring(x + 6)
+                    masterfiletext = masterfiletext.Substring(x + pageDivider.Length)
                 Else
                     Exit For
                 End If
